@@ -1,0 +1,3 @@
+Public Class frmDisplay
+
+End Class
