@@ -137,10 +137,11 @@ Public Class frmProject5
         Else
             strName = txtPassName.Text
         End If
-        ' if no room add to waiting list
-        If intPassengerTotal >= conPASSENGERMAX Then
+        ' if no room add to waiting list, unless already on plane
+        If intPassengerTotal >= conPASSENGERMAX And CheckPassExists(strName) = conOK Then
             strMsg = AddToWaitList(strName)
             Display_Chart()
+            MsgBox(strMsg)
             Exit Sub
         End If
 
@@ -305,16 +306,18 @@ Public Class frmProject5
         Dim intJ As Integer
         Dim intK As Integer
         Dim intWaitLength As Integer
+        ' names are stored cut to 25 chars when added
+        Dim strName As String = Strings.Left(txtPassName.Text, 25)
         ' CheckPassExists returns conOK only when no seat holds the name, so conOK here means the
         ' name is not on the plane.
-        If txtPassName.Text = "" Or CheckPassExists(txtPassName.Text) = conOK Then
+        If txtPassName.Text = "" Or CheckPassExists(strName) = conOK Then
             MsgBox("Must enter Name or Name is not on the plane.")
             Exit Sub
         End If
         For intI = 1 To 10
             For intJ = 1 To 4
                 If aryStrSeatingChart(intI, intJ) <> "" Then
-                    If aryStrSeatingChart(intI, intJ).ToUpper = txtPassName.Text.ToUpper Then
+                    If aryStrSeatingChart(intI, intJ).ToUpper = strName.ToUpper Then
                         '' found name, remove and assign seat to waitlist passenger (first not waiting name)
                         If aryStrWaitingList.Length > 1 Then
                             ' take first name

@@ -86,9 +86,10 @@ Public Class frmProject5Tests
         Add("Zed")
         Add("Amy")
         Add("ZED")
+        Add("p1")
         Assert.Equal("1:Zed" & vbNewLine & "2:Amy" & vbNewLine, Waiting)
         Assert.Equal("Passenger Count: 40", Count)
-        Assert.Equal(0, intDialogs)
+        Assert.Equal(4, intDialogs)
     End Sub
 
     <Fact>
