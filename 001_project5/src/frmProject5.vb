@@ -54,7 +54,6 @@ Public Class frmProject5
         'the number of passengers to seat
         Dim strArg As String = Command()
         Dim intReturn As Integer = 0
-        Dim intNumPass As Integer
         If strArg <> "" Then
             If IsNumeric(strArg) = False Then
                 Return intReturn
@@ -69,9 +68,7 @@ Public Class frmProject5
             End If
         End If
 
-        intNumPass = intReturn
-
-        Return intNumPass
+        Return intReturn
     End Function
 
     Private Sub Display_Chart()
