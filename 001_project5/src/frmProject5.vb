@@ -95,8 +95,8 @@ Public Class frmProject5
         lblPassCount.Text = "Passenger Count: " & intPassengerTotal
 
         strSeatingChart = ""
-        Dim intPassTotal As Integer = aryStrWaitingList.GetUpperBound(0)
-        For intI = 1 To intPassTotal
+        Dim intWaitTotal As Integer = aryStrWaitingList.GetUpperBound(0)
+        For intI = 1 To intWaitTotal
             strSeatingChart &= intI & ":" & aryStrWaitingList(intI) & vbNewLine
         Next
         txtWaiting.Text = strSeatingChart
@@ -261,8 +261,8 @@ Public Class frmProject5
         Dim intI As Integer
         Dim strMsg As String
         strMsg = "Passenger added to waitlist"
-        Dim intPassTotal As Integer = aryStrWaitingList.GetUpperBound(0)
-        For intI = 1 To intPassTotal
+        Dim intWaitTotal As Integer = aryStrWaitingList.GetUpperBound(0)
+        For intI = 1 To intWaitTotal
             '' ignore case
             If aryStrWaitingList(intI).ToUpper = strName.ToUpper Then
                 strMsg = "Passenger already on waitlist."
@@ -270,11 +270,11 @@ Public Class frmProject5
             End If
         Next
 
-        intPassTotal += 1
+        intWaitTotal += 1
         ' Grows the list by one and keeps existing names. The new name lands at the new upper
         ' bound.
-        ReDim Preserve aryStrWaitingList(intPassTotal)
-        aryStrWaitingList(intPassTotal) = strName
+        ReDim Preserve aryStrWaitingList(intWaitTotal)
+        aryStrWaitingList(intWaitTotal) = strName
         Return strMsg
     End Function
 
@@ -377,8 +377,8 @@ Public Class frmProject5
         Next
 
         ' Length - 1 skips the placeholder at index 0.
-        Dim intPassTotal As Integer = aryStrWaitingList.Length - 1
-        For intI = 1 To intPassTotal
+        Dim intWaitTotal As Integer = aryStrWaitingList.Length - 1
+        For intI = 1 To intWaitTotal
             strMsg &= "Waiting-" & intI & ":" & aryStrWaitingList(intI) & vbNewLine
         Next
 
